@@ -30,6 +30,7 @@ Partial Class Form1
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FindToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReplaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FormatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -80,7 +81,7 @@ Partial Class Form1
         'SaveAsToolStripMenuItem
         '
         Me.SaveAsToolStripMenuItem.Name = "SaveAsToolStripMenuItem"
-        Me.SaveAsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift), System.Windows.Forms.Keys)
+        Me.SaveAsToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
         Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
         Me.SaveAsToolStripMenuItem.Text = "Save &As..."
         '
@@ -97,7 +98,7 @@ Partial Class Form1
         '
         'EditToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.ReplaceToolStripMenuItem})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.FindToolStripMenuItem, Me.ReplaceToolStripMenuItem})
         Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.EditToolStripMenuItem.Text = "&Edit"
@@ -105,8 +106,16 @@ Partial Class Form1
         'UndoToolStripMenuItem
         '
         Me.UndoToolStripMenuItem.Name = "UndoToolStripMenuItem"
-        Me.UndoToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
+        Me.UndoToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
         Me.UndoToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.UndoToolStripMenuItem.Text = "&Undo"
+        '
+        'FindToolStripMenuItem
+        '
+        Me.FindToolStripMenuItem.Name = "FindToolStripMenuItem"
+        Me.FindToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F), System.Windows.Forms.Keys)
+        Me.FindToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.FindToolStripMenuItem.Text = "&Find..."
         '
         'ReplaceToolStripMenuItem
         '
@@ -169,6 +178,7 @@ Partial Class Form1
     Private WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents FindToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents ReplaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents FormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
