@@ -15,7 +15,7 @@ Public Class findreplace
         If i = 0 Then
             i = InStr(1, Form1.mText1.Text, find.Text, compare)
         Else
-            i = InStr(i, Form1.mText1.Text, find.Text, compare)
+            i = InStr(i + 1, Form1.mText1.Text, find.Text, compare)
         End If
         If i = 0 Then
             MessageBox.Show("''" & find.Text.ToString & "'' not found.", _
@@ -29,6 +29,8 @@ Public Class findreplace
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim counter As Integer
+        s = 0
+        sp = 0
         Do Until s = -1
             If mcheck.Checked = True Then
                 s = Form1.mText1.Find(find.Text, sp, RichTextBoxFinds.MatchCase)
@@ -57,6 +59,8 @@ Public Class findreplace
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim counter As Integer
+        s = 0
+        sp = 0
         Do Until s = -1
             If mcheck.Checked = True Then
                 s = Form1.mText1.Find(find.Text, sp, RichTextBoxFinds.MatchCase)
@@ -64,7 +68,7 @@ Public Class findreplace
                 s = Form1.mText1.Find(find.Text, sp, RichTextBoxFinds.None)
             End If
             If s >= 0 Then
-                sp = s + find.Text.Length
+                sp = s + replac.Text.Length
                 Form1.mText1.SelectionStart = s
                 Form1.mText1.SelectionLength = find.Text.Length
                 Form1.mText1.SelectedText = replac.Text
@@ -95,6 +99,7 @@ Public Class findreplace
             Form1.mText1.SelectionLength = find.Text.Length
             Me.Button4.Text = "Find Next"
         ElseIf s = -1 Then
+            sp = 0
             MessageBox.Show("''" & find.Text.ToString & "'' not found", "No Matches", _
             MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If

@@ -3,6 +3,7 @@
 Public Class StartTests
     <Fact>
     Public Sub StartOpensNotepadWithItsMenusAndIcon()
+        Global.SynoRen.My.MyProject.Forms.Form1 = Nothing
         Dim app = Global.SynoRen.My.MyProject.Application
         Dim main As Form = Nothing
         Dim menus As String = Nothing

@@ -11,9 +11,23 @@ Module Ui
             .findreplace = Nothing
             .info = Nothing
             .Form1.Show()
+            Guard()
             Return .Form1
         End With
     End Function
+
+    ' Closes a modal window that no answer took within a second, so that a broken job fails instead of hanging.
+    Private Sub Guard()
+        Dim seen As Form = Nothing
+        Dim t As New Timer With {.Interval = 1000}
+        AddHandler t.Tick, Sub()
+                               Dim w = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) f.Modal)
+                               If w IsNot Nothing AndAlso w Is seen Then w.Close()
+                               seen = w
+                           End Sub
+        Timers.Add(t)
+        t.Start()
+    End Sub
 
     ' Clicks the menu item reached through its texts, such as "&Edit", "&Undo".
     Sub Click(ByVal ParamArray path() As String)
