@@ -32,6 +32,7 @@ Partial Class Form1
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FindToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReplaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InformationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FormatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mText1 = New System.Windows.Forms.RichTextBox
@@ -98,7 +99,7 @@ Partial Class Form1
         '
         'EditToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.FindToolStripMenuItem, Me.ReplaceToolStripMenuItem})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.FindToolStripMenuItem, Me.ReplaceToolStripMenuItem, Me.InformationToolStripMenuItem})
         Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.EditToolStripMenuItem.Text = "&Edit"
@@ -123,6 +124,12 @@ Partial Class Form1
         Me.ReplaceToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
         Me.ReplaceToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
         Me.ReplaceToolStripMenuItem.Text = "&Replace"
+        '
+        'InformationToolStripMenuItem
+        '
+        Me.InformationToolStripMenuItem.Name = "InformationToolStripMenuItem"
+        Me.InformationToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.InformationToolStripMenuItem.Text = "&Information..."
         '
         'FormatToolStripMenuItem
         '
@@ -180,6 +187,7 @@ Partial Class Form1
     Private WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents FindToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents ReplaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents InformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents FormatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mText1 As System.Windows.Forms.RichTextBox

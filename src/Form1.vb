@@ -83,6 +83,10 @@ EE:
         findreplace.Button5.Visible = False
         findreplace.ShowDialog()
     End Sub
+    Private Sub InformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InformationToolStripMenuItem.Click
+        info.fill(mText1.Text)
+        info.ShowDialog()
+    End Sub
     Private Sub mText1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.Text = Me.Text.TrimEnd("*")
     End Sub
