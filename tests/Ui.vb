@@ -64,13 +64,14 @@ Module Ui
         Return said
     End Function
 
-    ' Answers the next file dialog captioned caption with path and its button.
-    Sub Choose(ByVal caption As String, ByVal path As String, ByVal button As String)
+    ' Answers the next file dialog captioned caption with path and its button, then does after.
+    Sub Choose(ByVal caption As String, ByVal path As String, ByVal button As String, Optional ByVal after As Action = Nothing)
         IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "Desktop"))
         Answer(caption, Sub(w)
                             Dim label = w.Controls.OfType(Of Label).First(Function(l) l.Text = "File name:")
                             w.Controls.OfType(Of ComboBox).First(Function(c) c.Top = label.Top).Text = path
                             Press(w, button)
+                            after?.Invoke()
                         End Sub)
     End Sub
 
