@@ -4,8 +4,10 @@ Public Class Form1
             Dim i As String = SaveFileDialog1.FileName
             On Error GoTo EE
             mText1.SaveFile(i, RichTextBoxStreamType.PlainText)
-EE:
             mText1.Modified = False
+            Exit Sub
+EE:
+            MessageBox.Show(Err.Description & " " & Err.Number)
         End If
     End Sub
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
@@ -20,6 +22,10 @@ EE:
         End If
     End Sub
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        ' Asks to save unsaved changes first, as closing the window does.
+        Dim closing As New FormClosingEventArgs(CloseReason.None, False)
+        Form1_FormClosing(Me, closing)
+        If closing.Cancel Then Exit Sub
         If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
             On Error GoTo EE
             mText1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
@@ -37,7 +43,7 @@ EE:
             Select Case MessageBox.Show("Do you want to save the changes to " & IIf(SaveFileDialog1.FileName = "", "Untitled", SaveFileDialog1.FileName) & "?", "Notepad", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     SaveToolStripMenuItem_Click(Me, e)
-                    SaveFileDialog1.FileName = ""
+                    If mText1.Modified = True And mText1.Text <> "" Then Exit Sub
                     mText1.Clear()
                     mText1.Modified = False
                 Case Windows.Forms.DialogResult.No
@@ -48,6 +54,7 @@ EE:
             End Select
         Else : mText1.Clear()
         End If
+        SaveFileDialog1.FileName = ""
         Me.Text = Me.Text.TrimEnd("*")
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -67,6 +74,7 @@ EE:
             Select Case MessageBox.Show("Do you want to save the changes to " & IIf(SaveFileDialog1.FileName = "", "Untitled", SaveFileDialog1.FileName) & "?", "Notepad", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     SaveToolStripMenuItem_Click(Me, e)
+                    e.Cancel = mText1.Modified = True And mText1.Text <> ""
                 Case Windows.Forms.DialogResult.Cancel
                     e.Cancel = 1
             End Select

@@ -3,7 +3,7 @@ Public Class findreplace
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim compare As Microsoft.VisualBasic.CompareMethod
         Dim i As Integer
-        If Form1.mText1.SelectedText.Length <> 0 Then
+        If Form1.mText1.SelectedText.Length <> 0 AndAlso String.Compare(Form1.mText1.SelectedText, find.Text, Not mcheck.Checked) = 0 Then
             Form1.mText1.SelectedText = replac.Text
         End If
         i = Form1.mText1.SelectionStart
@@ -88,6 +88,7 @@ Public Class findreplace
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If sp > Form1.mText1.TextLength Then sp = 0
         If mcheck.Checked = True Then
             s = Form1.mText1.Find(find.Text, sp, RichTextBoxFinds.MatchCase)
         Else

@@ -26,6 +26,15 @@ Public Class FindReplaceTests
         Assert.Equal({"''cat'' not found"}, said)
         d.Button4.PerformClick()
         Assert.Equal({0, 3}, {m.SelectionStart, m.SelectionLength})
+        d.Button4.PerformClick()
+        m.Text = "a cat"
+        d.Button4.PerformClick()
+        Assert.Equal({2, 3}, {m.SelectionStart, m.SelectionLength})
+        Reply("No Matches", "OK")
+        d.Button4.PerformClick()
+        Dim found = Reply("Found", "OK")
+        d.Button3.PerformClick()
+        Assert.Equal({"1 Occurrence(s) Found."}, found)
     End Sub
 
     <Fact>
@@ -38,6 +47,10 @@ Public Class FindReplaceTests
         d.Button1.PerformClick()
         Assert.Equal("baa", m.Text)
         Assert.Equal({2, 1}, {m.SelectionStart, m.SelectionLength})
+        m.Select(0, 1)
+        d.Button1.PerformClick()
+        Assert.Equal("baa", m.Text)
+        Assert.Equal({1, 1}, {m.SelectionStart, m.SelectionLength})
     End Sub
 
     <Fact>
