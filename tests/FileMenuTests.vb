@@ -81,11 +81,11 @@ Public Class FileMenuTests
         Assert.Equal("one", IO.File.ReadAllText(path))
         Assert.False(f.mText1.Modified)
         f.mText1.SelectedText = " two"
-        Dim folder = NewPath()
-        Choose("Save As", folder, "Save", Sub() IO.Directory.CreateDirectory(folder))
+        Dim unwritable = NewPath()
+        Choose("Save As", unwritable, "Save", Sub() IO.Directory.CreateDirectory(unwritable))
         Dim said = Reply("", "OK")
         Click("&File", "Save &As...")
-        Assert.Contains(folder, said.Single())
+        Assert.Contains(unwritable, said.Single())
         Assert.True(f.mText1.Modified)
     End Sub
 
