@@ -1,9 +1,8 @@
 Public Class Form1
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
-            Dim i As String = SaveFileDialog1.FileName
             On Error GoTo EE
-            mText1.SaveFile(i, RichTextBoxStreamType.PlainText)
+            mText1.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
             mText1.Modified = False
             Exit Sub
 EE:
@@ -31,7 +30,7 @@ EE:
             mText1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
             SaveFileDialog1.FileName = OpenFileDialog1.FileName
             mText1.Modified = False
-            Me.Text = OpenFileDialog1.FileName.ToString & " - Notepad"
+            Me.Text = OpenFileDialog1.FileName & " - Notepad"
             Exit Sub
 EE:
             mText1.Modified = False
@@ -76,7 +75,7 @@ EE:
                     SaveToolStripMenuItem_Click(Me, e)
                     e.Cancel = mText1.Modified = True And mText1.Text <> ""
                 Case Windows.Forms.DialogResult.Cancel
-                    e.Cancel = 1
+                    e.Cancel = True
             End Select
         End If
     End Sub
