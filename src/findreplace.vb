@@ -18,7 +18,7 @@ Public Class findreplace
             i = InStr(i + 1, Form1.mText1.Text, find.Text, compare)
         End If
         If i = 0 Then
-            MessageBox.Show("''" & find.Text.ToString & "'' not found.", _
+            MessageBox.Show("''" & find.Text & "'' not found.", _
                                 "No Matches", MessageBoxButtons.OK, _
                                     MessageBoxIcon.Information)
         Else
@@ -47,7 +47,7 @@ Public Class findreplace
             End If
         Loop
         If counter = 0 Then
-            MessageBox.Show("''" & find.Text.ToString & "'' not found", "No Matches", _
+            MessageBox.Show("''" & find.Text & "'' not found", "No Matches", _
            MessageBoxButtons.OK, MessageBoxIcon.Information)
             s = 0
         ElseIf counter > 0 Then
@@ -77,7 +77,7 @@ Public Class findreplace
             End If
         Loop
         If counter = 0 Then
-            MessageBox.Show("''" & find.Text.ToString & "'' not found", "No Matches", _
+            MessageBox.Show("''" & find.Text & "'' not found", "No Matches", _
            MessageBoxButtons.OK, MessageBoxIcon.Information)
             s = 0
         ElseIf counter > 0 Then
@@ -101,7 +101,7 @@ Public Class findreplace
             Me.Button4.Text = "Find Next"
         ElseIf s = -1 Then
             sp = 0
-            MessageBox.Show("''" & find.Text.ToString & "'' not found", "No Matches", _
+            MessageBox.Show("''" & find.Text & "'' not found", "No Matches", _
             MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         Form1.mText1.Focus()
